@@ -880,6 +880,8 @@ SaveErr:
         Exit Sub
 
 OpenErr:
+        ' Closes the preset left open by a failed read, so later Saves and Opens can use file 1.
+        FileClose()
         MsgBox("Error Open file", MsgBoxStyle.OkOnly, "Open File: Error")
     End Sub
     Private Sub mnuSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveAs.Click
