@@ -21,7 +21,7 @@ Public Class JobTests
         Assert.Equal(11 * 7 + 2, Seen.Count)
         Assert.All(Seen.Where(Function(s) s.StartsWith("txt") OrElse s.StartsWith("pm") OrElse s.StartsWith("lbl")), Sub(s) Assert.EndsWith("=0", s))
         Assert.All(Seen.Where(Function(s) s.StartsWith("c") OrElse s.StartsWith("Combo")), Sub(s) Assert.EndsWith("=+", s))
-        Assert.All(Seen.Where(Function(s) s.StartsWith("l") AndAlso s.EndsWith("d=")), Sub(s) Assert.Matches("^l\d+d=$", s))
+        Assert.All(Seen.Where(Function(s) s Like "l#*d=*"), Sub(s) Assert.EndsWith("d=", s))
         Assert.Contains("spins dialog=True", Seen)
         Assert.Equal("No", GetSetting(Product, "FirstBoot", "FirstBoot"))
         Assert.Equal("1", GetSetting(Product, "Options", "DiceSpins"))
