@@ -42,7 +42,7 @@ Friend Class DiceEngine
         Dim x As Short  'Counting integer
 
         'Set up accurate parameters
-        lngGenerateSpins = Val(GetSetting(FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).ProductName, "Options", "DiceSpins", 0))
+        lngGenerateSpins = Val(GetSetting(FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).ProductName, "Options", "DiceSpins", 1))
 
         'Initialize random-number generator.
         Randomize()
@@ -50,7 +50,7 @@ Friend Class DiceEngine
         'Generate random value between 1 and "lngGenerateSpins".
         For x = 0 To lngGenerateSpins - 1
             ' Each pass overwrites the value, so only the last spin is returned, from 1 to
-            ' intDieType. If the stored DiceSpins is 0, the loop never runs and 0 is returned.
+            ' intDieType. With no DiceSpins stored, the default of 1 gives one pass.
             lngRandomNumber = Int((intDieType * Rnd()) + 1)
         Next
 

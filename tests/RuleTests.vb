@@ -7,7 +7,8 @@ Public Class RuleTests
         Minus.DiceRoll(1, 3, 2, "-", "-", 1)
         Assert.Equal("d1: -1,     d2: -1,     d3: -1,     ", Minus.strTheResult)
         Assert.Equal(-4, Minus.lngTotal)
-        ' With Randomize on, each die takes a random number of spins and still lands on the die.
+        ' With Randomize on and no spin count stored, each die still lands on the die.
+        FreshProfile()
         SaveSetting(Product, "Options", "Randomize", "1")
         Dim Plus As New XDiceGold.DiceEngine
         Plus.DiceRoll(1, 2, 3, "+", "+", 4)
