@@ -36,9 +36,8 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice2 As DiceEngine
         Dice2 = New DiceEngine
-        ' pm2 must hold a whole number from 0 to 32767, because CShort throws on empty text or a
-        ' larger value. The KeyPress filter only blocks typed non-digits.
-        Dice2.DiceRoll(2, txt2dm.Text, CShort(pm2.Text), Combo1.Text, c1.Text, pmt2.Text)
+        ' Val reads an empty pm2 or pmt2 as 0. The KeyPress filter only blocks typed non-digits.
+        Dice2.DiceRoll(2, txt2dm.Text, Val(pm2.Text), Combo1.Text, c1.Text, Val(pmt2.Text))
         l2d.Text = Dice2.strTheResult
         lbl2dtotal.Text = CStr(Dice2.lngTotal)
         ' Adds this die size's total to the running grand total. Command1_Click sets lblTotal to 0
@@ -51,7 +50,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice3 As DiceEngine
         Dice3 = New DiceEngine
-        Dice3.DiceRoll(3, txt3dm.Text, CShort(pm3.Text), Combo2.Text, c2.Text, pmt3.Text)
+        Dice3.DiceRoll(3, txt3dm.Text, Val(pm3.Text), Combo2.Text, c2.Text, Val(pmt3.Text))
         l3d.Text = Dice3.strTheResult
         lbl3dtotal.Text = CStr(Dice3.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice3.lngTotal))
@@ -61,7 +60,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice4 As DiceEngine
         Dice4 = New DiceEngine
-        Dice4.DiceRoll(4, txt4dm.Text, CShort(pm4.Text), Combo3.Text, c3.Text, pmt4.Text)
+        Dice4.DiceRoll(4, txt4dm.Text, Val(pm4.Text), Combo3.Text, c3.Text, Val(pmt4.Text))
         l4d.Text = Dice4.strTheResult
         lbl4dtotal.Text = CStr(Dice4.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice4.lngTotal))
@@ -71,7 +70,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice6 As DiceEngine
         Dice6 = New DiceEngine
-        Dice6.DiceRoll(6, txt6dm.Text, CShort(pm6.Text), Combo4.Text, c4.Text, pmt6.Text)
+        Dice6.DiceRoll(6, txt6dm.Text, Val(pm6.Text), Combo4.Text, c4.Text, Val(pmt6.Text))
         l6d.Text = Dice6.strTheResult
         lbl6dtotal.Text = CStr(Dice6.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice6.lngTotal))
@@ -81,7 +80,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice8 As DiceEngine
         Dice8 = New DiceEngine
-        Dice8.DiceRoll(8, txt8dm.Text, CShort(pm8.Text), Combo5.Text, c5.Text, pmt8.Text)
+        Dice8.DiceRoll(8, txt8dm.Text, Val(pm8.Text), Combo5.Text, c5.Text, Val(pmt8.Text))
         l8d.Text = Dice8.strTheResult
         lbl8dtotal.Text = CStr(Dice8.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice8.lngTotal))
@@ -91,7 +90,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice10 As DiceEngine
         Dice10 = New DiceEngine
-        Dice10.DiceRoll(10, txt10dm.Text, CShort(pm10.Text), Combo6.Text, c6.Text, pmt10.Text)
+        Dice10.DiceRoll(10, txt10dm.Text, Val(pm10.Text), Combo6.Text, c6.Text, Val(pmt10.Text))
         l10d.Text = Dice10.strTheResult
         lbl10dtotal.Text = CStr(Dice10.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice10.lngTotal))
@@ -101,7 +100,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice12 As DiceEngine
         Dice12 = New DiceEngine
-        Dice12.DiceRoll(12, txt12dm.Text, CShort(pm12.Text), Combo7.Text, c7.Text, pmt12.Text)
+        Dice12.DiceRoll(12, txt12dm.Text, Val(pm12.Text), Combo7.Text, c7.Text, Val(pmt12.Text))
         l12d.Text = Dice12.strTheResult
         lbl12dtotal.Text = CStr(Dice12.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice12.lngTotal))
@@ -111,7 +110,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice20 As DiceEngine
         Dice20 = New DiceEngine
-        Dice20.DiceRoll(20, txt20dm.Text, CShort(pm20.Text), Combo8.Text, c8.Text, pmt20.Text)
+        Dice20.DiceRoll(20, txt20dm.Text, Val(pm20.Text), Combo8.Text, c8.Text, Val(pmt20.Text))
         l20d.Text = Dice20.strTheResult
         lbl20dtotal.Text = CStr(Dice20.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice20.lngTotal))
@@ -121,7 +120,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice30 As DiceEngine
         Dice30 = New DiceEngine
-        Dice30.DiceRoll(30, txt30dm.Text, CShort(pm30.Text), Combo9.Text, c9.Text, pmt30.Text)
+        Dice30.DiceRoll(30, txt30dm.Text, Val(pm30.Text), Combo9.Text, c9.Text, Val(pmt30.Text))
         l30d.Text = Dice30.strTheResult
         lbl30dtotal.Text = CStr(Dice30.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice30.lngTotal))
@@ -131,7 +130,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice50 As DiceEngine
         Dice50 = New DiceEngine
-        Dice50.DiceRoll(50, txt50dm.Text, CShort(pm50.Text), Combo10.Text, c10.Text, pmt50.Text)
+        Dice50.DiceRoll(50, txt50dm.Text, Val(pm50.Text), Combo10.Text, c10.Text, Val(pmt50.Text))
         l50d.Text = Dice50.strTheResult
         lbl50dtotal.Text = CStr(Dice50.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice50.lngTotal))
@@ -141,7 +140,7 @@ Friend Class FrmXDice
         System.Windows.Forms.Application.DoEvents()
         Dim Dice100 As DiceEngine
         Dice100 = New DiceEngine
-        Dice100.DiceRoll(100, txt100dm.Text, CShort(pm100.Text), Combo11.Text, c11.Text, pmt100.Text)
+        Dice100.DiceRoll(100, txt100dm.Text, Val(pm100.Text), Combo11.Text, c11.Text, Val(pmt100.Text))
         l100d.Text = Dice100.strTheResult
         lbl100dtotal.Text = CStr(Dice100.lngTotal)
         lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice100.lngTotal))
@@ -154,8 +153,8 @@ Friend Class FrmXDice
         ' nested pass over the same grand total. It is re-enabled only after d100 returns.
         Command1.Enabled = False
 
-        ' Only the txtNdm boxes get a 0 default here. The pm and pmt boxes are passed on as they
-        ' stand.
+        ' Only the txtNdm boxes get a 0 default here. The pm and pmt boxes go through Val in each
+        ' dN routine, so an empty one counts as 0.
         If txt2dm.Text = "" Then txt2dm.Text = CStr(0)
         If txt3dm.Text = "" Then txt3dm.Text = CStr(0)
         If txt4dm.Text = "" Then txt4dm.Text = CStr(0)

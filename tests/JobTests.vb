@@ -30,13 +30,16 @@ Public Class JobTests
     <Fact> Sub RollShowsEachDieAndTotals()
         Dim Main As XDiceGold.FrmXDice = MainWindow()
         Main.txt6dm.Text = "3"
-        Main.pm6.Text = "1"
+        Main.pm6.Text = "40000"
         Main.pmt6.Text = "2"
         Main.txt2dm.Text = "4"
+        ' Empty modifier boxes count as 0.
+        Main.pm2.Text = ""
+        Main.pmt2.Text = ""
         Main.Command1.PerformClick()
         Dim Dice As Integer() = System.Text.RegularExpressions.Regex.Matches(Main.l6d.Text, "d\d: (-?\d+)").Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) CInt(m.Groups(1).Value)).ToArray()
         Assert.Equal(3, Dice.Length)
-        Assert.All(Dice, Sub(d) Assert.InRange(d, 2, 7))
+        Assert.All(Dice, Sub(d) Assert.InRange(d, 40001, 40006))
         Assert.Equal(CStr(Dice.Sum() + 2), Main.lbl6dtotal.Text)
         Assert.InRange(CInt(Main.lbl2dtotal.Text), 4, 8)
         Assert.Equal(CStr(Dice.Sum() + 2 + CInt(Main.lbl2dtotal.Text)), Main.lblTotal.Text)
