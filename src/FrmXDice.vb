@@ -777,7 +777,7 @@ Friend Class FrmXDice
         pm100.SelectionStart = 0
         pm100.SelectionLength = Len(pm100.Text)
     End Sub
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
+    Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
         On Error GoTo SaveErr
         ' With no preset name yet, Save behaves as Save As so the user picks a file. strPresetName
         ' is set by Open and Save As and cleared by Unload Preset.
@@ -788,7 +788,7 @@ Friend Class FrmXDice
             FileOpen(1, strPresetName, OpenMode.Output, OpenAccess.Write)
             ' This field order is the preset file format: the eleven c boxes, then the pmt, pm,
             ' Combo and txt boxes, 55 fields in all. Write separates them with commas and puts
-            ' strings in quotes. The Input calls in MenuItem2_Click read them back in exactly this
+            ' strings in quotes. The Input calls in mnuOpen_Click read them back in exactly this
             ' order, so any change here must also be made there and in mnuSaveAs_Click.
             Write(1, c1.SelectedItem, c2.SelectedItem, c3.SelectedItem, c4.SelectedItem, c5.SelectedItem, c6.SelectedItem, c7.SelectedItem, c8.SelectedItem, c9.SelectedItem, c10.SelectedItem, c11.SelectedItem, pmt2.Text, pmt3.Text, pmt4.Text, pmt6.Text, pmt8.Text, pmt10.Text, pmt12.Text, pmt20.Text, pmt30.Text, pmt50.Text, pmt100.Text, pm2.Text, pm3.Text, pm4.Text, pm6.Text, pm8.Text, pm10.Text, pm12.Text, pm20.Text, pm30.Text, pm50.Text, pm100.Text, Combo1.SelectedItem, Combo2.SelectedItem, Combo3.SelectedItem, Combo4.SelectedItem, Combo5.SelectedItem, Combo6.SelectedItem, Combo7.SelectedItem, Combo8.SelectedItem, Combo9.SelectedItem, Combo10.SelectedItem, Combo11.SelectedItem, txt2dm.Text, txt3dm.Text, txt4dm.Text, txt6dm.Text, txt8dm.Text, txt10dm.Text, txt12dm.Text, txt20dm.Text, txt30dm.Text, txt50dm.Text, txt100dm.Text)
             FileClose(1)
@@ -798,7 +798,7 @@ SaveErr:
         ' Reports the failure; strPresetName is not changed on this path.
         MsgBox("Error Saving file", MsgBoxStyle.OkOnly, "Save File: Error")
     End Sub
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpen.Click
+    Private Sub mnuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpen.Click
         On Error GoTo OpenErr
         ' Starts in the presets folder beside the executable and lists only .dpf files; the user
         ' can still browse elsewhere.
@@ -894,8 +894,8 @@ OpenErr:
         Dim strFileName As String
         strFileName = SFD.FileName
         FileOpen(1, strFileName, OpenMode.Output, OpenAccess.Write)
-        ' Must stay identical to the Write in MenuItem1_Click. Both produce the 55-field layout
-        ' that MenuItem2_Click reads back.
+        ' Must stay identical to the Write in mnuSave_Click. Both produce the 55-field layout
+        ' that mnuOpen_Click reads back.
         Write(1, c1.SelectedItem, c2.SelectedItem, c3.SelectedItem, c4.SelectedItem, c5.SelectedItem, c6.SelectedItem, c7.SelectedItem, c8.SelectedItem, c9.SelectedItem, c10.SelectedItem, c11.SelectedItem, pmt2.Text, pmt3.Text, pmt4.Text, pmt6.Text, pmt8.Text, pmt10.Text, pmt12.Text, pmt20.Text, pmt30.Text, pmt50.Text, pmt100.Text, pm2.Text, pm3.Text, pm4.Text, pm6.Text, pm8.Text, pm10.Text, pm12.Text, pm20.Text, pm30.Text, pm50.Text, pm100.Text, Combo1.SelectedItem, Combo2.SelectedItem, Combo3.SelectedItem, Combo4.SelectedItem, Combo5.SelectedItem, Combo6.SelectedItem, Combo7.SelectedItem, Combo8.SelectedItem, Combo9.SelectedItem, Combo10.SelectedItem, Combo11.SelectedItem, txt2dm.Text, txt3dm.Text, txt4dm.Text, txt6dm.Text, txt8dm.Text, txt10dm.Text, txt12dm.Text, txt20dm.Text, txt30dm.Text, txt50dm.Text, txt100dm.Text)
         FileClose()
         ' From now on a plain Save writes to this file without asking.
@@ -991,7 +991,7 @@ SaveAsErr:
         lbl100dtotal.Text = "0"
         lblTotal.Text = "0"
     End Sub
-    Private Sub MenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUnloadPreset.Click
+    Private Sub mnuUnloadPreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUnloadPreset.Click
         ' Cleared before the reset, so the next Save asks for a file instead of overwriting the
         ' unloaded preset.
         strPresetName = ""
