@@ -65,7 +65,7 @@ Partial Friend Class FrmDiceSpin
 	Private Sub FrmDiceSpin_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		txtSpins.Text = CStr(intSpins.DiceSpins(0, True, False)) 'default value for this dialog box.
         ' With nothing saved yet, "0" leaves the box unchecked.
-        chkRandomize.CheckState = CShort(GetSetting(System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).ProductName, "Options", "Randomize", CStr(0)))
+        chkRandomize.CheckState = CShort(GetSetting(System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).ProductName, "Options", "Randomize", "0"))
 		If chkRandomize.CheckState = System.Windows.Forms.CheckState.Checked Then
 			txtSpins.Enabled = False
 		Else

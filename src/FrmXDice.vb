@@ -43,7 +43,7 @@ Friend Class FrmXDice
         ' Adds this die size's total to the running grand total. Command1_Click sets lblTotal to 0
         ' first, so the sum covers only the current roll. Example: lblTotal "17" and lngTotal 5
         ' give "22".
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice2.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice2.lngTotal)
     End Sub
 
     Private Sub d3()
@@ -53,7 +53,7 @@ Friend Class FrmXDice
         Dice3.DiceRoll(3, txt3dm.Text, Val(pm3.Text), Combo2.Text, c2.Text, Val(pmt3.Text))
         l3d.Text = Dice3.strTheResult
         lbl3dtotal.Text = CStr(Dice3.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice3.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice3.lngTotal)
     End Sub
 
     Private Sub d4()
@@ -63,7 +63,7 @@ Friend Class FrmXDice
         Dice4.DiceRoll(4, txt4dm.Text, Val(pm4.Text), Combo3.Text, c3.Text, Val(pmt4.Text))
         l4d.Text = Dice4.strTheResult
         lbl4dtotal.Text = CStr(Dice4.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice4.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice4.lngTotal)
     End Sub
 
     Private Sub d6()
@@ -73,7 +73,7 @@ Friend Class FrmXDice
         Dice6.DiceRoll(6, txt6dm.Text, Val(pm6.Text), Combo4.Text, c4.Text, Val(pmt6.Text))
         l6d.Text = Dice6.strTheResult
         lbl6dtotal.Text = CStr(Dice6.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice6.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice6.lngTotal)
     End Sub
 
     Private Sub d8()
@@ -83,7 +83,7 @@ Friend Class FrmXDice
         Dice8.DiceRoll(8, txt8dm.Text, Val(pm8.Text), Combo5.Text, c5.Text, Val(pmt8.Text))
         l8d.Text = Dice8.strTheResult
         lbl8dtotal.Text = CStr(Dice8.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice8.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice8.lngTotal)
     End Sub
 
     Private Sub d10()
@@ -93,7 +93,7 @@ Friend Class FrmXDice
         Dice10.DiceRoll(10, txt10dm.Text, Val(pm10.Text), Combo6.Text, c6.Text, Val(pmt10.Text))
         l10d.Text = Dice10.strTheResult
         lbl10dtotal.Text = CStr(Dice10.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice10.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice10.lngTotal)
     End Sub
 
     Private Sub d12()
@@ -103,7 +103,7 @@ Friend Class FrmXDice
         Dice12.DiceRoll(12, txt12dm.Text, Val(pm12.Text), Combo7.Text, c7.Text, Val(pmt12.Text))
         l12d.Text = Dice12.strTheResult
         lbl12dtotal.Text = CStr(Dice12.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice12.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice12.lngTotal)
     End Sub
 
     Private Sub d20()
@@ -113,7 +113,7 @@ Friend Class FrmXDice
         Dice20.DiceRoll(20, txt20dm.Text, Val(pm20.Text), Combo8.Text, c8.Text, Val(pmt20.Text))
         l20d.Text = Dice20.strTheResult
         lbl20dtotal.Text = CStr(Dice20.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice20.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice20.lngTotal)
     End Sub
 
     Private Sub d30()
@@ -123,7 +123,7 @@ Friend Class FrmXDice
         Dice30.DiceRoll(30, txt30dm.Text, Val(pm30.Text), Combo9.Text, c9.Text, Val(pmt30.Text))
         l30d.Text = Dice30.strTheResult
         lbl30dtotal.Text = CStr(Dice30.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice30.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice30.lngTotal)
     End Sub
 
     Private Sub d50()
@@ -133,7 +133,7 @@ Friend Class FrmXDice
         Dice50.DiceRoll(50, txt50dm.Text, Val(pm50.Text), Combo10.Text, c10.Text, Val(pmt50.Text))
         l50d.Text = Dice50.strTheResult
         lbl50dtotal.Text = CStr(Dice50.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice50.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice50.lngTotal)
     End Sub
 
     Private Sub d100()
@@ -143,29 +143,29 @@ Friend Class FrmXDice
         Dice100.DiceRoll(100, txt100dm.Text, Val(pm100.Text), Combo11.Text, c11.Text, Val(pmt100.Text))
         l100d.Text = Dice100.strTheResult
         lbl100dtotal.Text = CStr(Dice100.lngTotal)
-        lblTotal.Text = Val(CStr(CDbl(lblTotal.Text) + Dice100.lngTotal))
+        lblTotal.Text = CStr(CDbl(lblTotal.Text) + Dice100.lngTotal)
     End Sub
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' The grand total must start at 0 because each dN routine adds to whatever lblTotal holds.
-        lblTotal.Text = CStr(0)
+        lblTotal.Text = "0"
         ' Disabled while the eleven rolls run, so a click delivered by DoEvents cannot start a
         ' nested pass over the same grand total. It is re-enabled only after d100 returns.
         Command1.Enabled = False
 
         ' Only the txtNdm boxes get a 0 default here. The pm and pmt boxes go through Val in each
         ' dN routine, so an empty one counts as 0.
-        If txt2dm.Text = "" Then txt2dm.Text = CStr(0)
-        If txt3dm.Text = "" Then txt3dm.Text = CStr(0)
-        If txt4dm.Text = "" Then txt4dm.Text = CStr(0)
-        If txt6dm.Text = "" Then txt6dm.Text = CStr(0)
-        If txt8dm.Text = "" Then txt8dm.Text = CStr(0)
-        If txt10dm.Text = "" Then txt10dm.Text = CStr(0)
-        If txt12dm.Text = "" Then txt12dm.Text = CStr(0)
-        If txt20dm.Text = "" Then txt20dm.Text = CStr(0)
-        If txt30dm.Text = "" Then txt30dm.Text = CStr(0)
-        If txt50dm.Text = "" Then txt50dm.Text = CStr(0)
-        If txt100dm.Text = "" Then txt100dm.Text = CStr(0)
+        If txt2dm.Text = "" Then txt2dm.Text = "0"
+        If txt3dm.Text = "" Then txt3dm.Text = "0"
+        If txt4dm.Text = "" Then txt4dm.Text = "0"
+        If txt6dm.Text = "" Then txt6dm.Text = "0"
+        If txt8dm.Text = "" Then txt8dm.Text = "0"
+        If txt10dm.Text = "" Then txt10dm.Text = "0"
+        If txt12dm.Text = "" Then txt12dm.Text = "0"
+        If txt20dm.Text = "" Then txt20dm.Text = "0"
+        If txt30dm.Text = "" Then txt30dm.Text = "0"
+        If txt50dm.Text = "" Then txt50dm.Text = "0"
+        If txt100dm.Text = "" Then txt100dm.Text = "0"
 
         ' This order sets the sequence in which results appear and the grand total is built, one
         ' die size at a time.
