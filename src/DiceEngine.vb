@@ -64,7 +64,7 @@ Friend Class DiceEngine
     ''' Returns no value. Results go to strTheResult and lngTotal, which both keep adding across
     ''' calls because nothing here resets them.
     ''' </summary>
-    Function DiceRoll(ByVal lngDieType As Integer, ByVal lngDieAmount As Integer, ByRef lngPlusMinusNum As Integer, ByVal strPlusMinus As String, ByVal lngPlusMinusTotalType As String, ByVal lngPlusMinusTotalNum As Integer)
+    Function DiceRoll(ByVal lngDieType As Integer, ByVal lngDieAmount As Integer, ByRef lngPlusMinusNum As Integer, ByVal strPlusMinus As String, ByVal strPlusMinusTotalType As String, ByVal lngPlusMinusTotalNum As Integer)
         ' The upper bound is lngDieAmount, so there is one slot more than dice rolled. Only 0 to
         ' lngDieAmount - 1 is used.
         Dim DiceAmount(lngDieAmount) As Object    'Set size of Array
@@ -117,7 +117,7 @@ Friend Class DiceEngine
         Next
 
         ' Any type but "+" subtracts. For example, dice of 3 and 5 with "+" 2 add 10 to lngTotal.
-        If lngPlusMinusTotalType = "+" Then
+        If strPlusMinusTotalType = "+" Then
             lngTotal = lngTotal + lngPlusMinusTotalNum
         Else    '+_type = "-"
             lngTotal = lngTotal - lngPlusMinusTotalNum
