@@ -37,7 +37,7 @@ Partial Friend Class FrmDiceSpin
 		End Set
 	End Property
 #End Region
-	Dim intSpins As New DiceEngine
+	Dim objDiceEngine As New DiceEngine
 	Private Sub chkRandomize_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkRandomize.CheckStateChanged
 		If chkRandomize.CheckState = System.Windows.Forms.CheckState.Checked Then
 			txtSpins.Enabled = False
@@ -49,10 +49,10 @@ Partial Friend Class FrmDiceSpin
 	Private Sub cmdSpinsDice_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSpinsDice.Click
 		' Only Unchecked passes False; Checked or Indeterminate asks for random spins. Val gives 0
 		' when the box is empty.
-		If chkRandomize.CheckState = 0 Then
-            intXSpins = intSpins.DiceSpins(Val(txtSpins.Text), False, False) 'Set type of dice and amount of spins.
+		If chkRandomize.CheckState = System.Windows.Forms.CheckState.Unchecked Then
+            intXSpins = objDiceEngine.DiceSpins(Val(txtSpins.Text), False, False) 'Set type of dice and amount of spins.
         Else
-            intXSpins = intSpins.DiceSpins(Val(txtSpins.Text), False, True) 'Set type of dice and amount of spins.
+            intXSpins = objDiceEngine.DiceSpins(Val(txtSpins.Text), False, True) 'Set type of dice and amount of spins.
         End If
         ' The key must match the one read in Load, or the choice will not be restored.
         SaveSetting(System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).ProductName, "Options", "Randomize", CStr(chkRandomize.CheckState))
@@ -63,7 +63,7 @@ Partial Friend Class FrmDiceSpin
     End Sub
 	
 	Private Sub FrmDiceSpin_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		txtSpins.Text = CStr(intSpins.DiceSpins(0, True, False)) 'default value for this dialog box.
+		txtSpins.Text = CStr(objDiceEngine.DiceSpins(0, True, False)) 'default value for this dialog box.
         ' With nothing saved yet, "0" leaves the box unchecked.
         chkRandomize.CheckState = CShort(GetSetting(System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).ProductName, "Options", "Randomize", "0"))
 		If chkRandomize.CheckState = System.Windows.Forms.CheckState.Checked Then
